@@ -1,0 +1,106 @@
+Public Class frmMain
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    Dim strString As String
+    Dim strPassword As String
+    Private ReadOnly rng As New System.Security.Cryptography.RNGCryptoServiceProvider
+
+    Private Function RandomIndex(ByVal count As Integer) As Integer
+        Dim bytes(3) As Byte
+        Dim value As UInteger
+        ' Rejection sampling keeps every result equally likely: for count 26, MaxValue Mod 26 is
+        ' 21, so limit is 4294967274, a multiple of 26, and the top 21 values are redrawn. count
+        ' must be positive.
+        Dim limit As UInteger = UInteger.MaxValue - (UInteger.MaxValue Mod CUInt(count))
+        Do
+            rng.GetBytes(bytes)
+            value = BitConverter.ToUInt32(bytes, 0)
+        Loop While value >= limit
+        Return CInt(value Mod CUInt(count))
+    End Function
+
+    Private Sub cmdGenerize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGenerize.Click
+        If IsNumeric(txtLength.Text) Then
+            txtPassword.Clear()
+            strString = ""
+            ' The helpers append to strPassword, so it must be cleared before each run.
+            strPassword = ""
+
+            Dim Lenght As Integer
+            Dim i As Integer
+            Lenght = txtLength.Text
+            Dim strCase As Integer = 0
+
+            ' A zero or negative length runs no passes and leaves the password empty. MaxLength 2
+            ' caps the length at 99.
+            For i = 1 To Lenght
+                ' Each class has a 1/3 chance, so any one digit appears with chance 1/30 and any
+                ' one letter with 1/78.
+                strCase = RandomIndex(3)
+                If strCase = 0 Then
+                    upper()
+                ElseIf strCase = 1 Then
+                    lower()
+                ElseIf strCase = 2 Then
+                    number()
+                End If
+            Next
+            txtPassword.Text = strPassword
+        Else
+            MessageBox.Show("Input was not numeric", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+
+    End Sub
+    Public Sub upper()
+        Dim strUpper As Integer = 0
+        Dim UpperChars As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
+        strUpper = RandomIndex(26)
+        strString = UpperChars.Chars(strUpper)
+        strPassword = strPassword + strString
+    End Sub
+    Public Sub lower()
+        Dim strLower As Integer = 0
+        Dim LowerChars As String = "abcdefghijklmnopqrstuvwxyz"
+        strLower = RandomIndex(26)
+        strString = LowerChars.Chars(strLower)
+        strPassword = strPassword + strString
+    End Sub
+    Public Sub number()
+        Dim intNumber As Integer = 0
+        intNumber = RandomIndex(10)
+        ' Converts the number 0 to 9 to its one-digit text.
+        strString = intNumber
+        strPassword = strPassword + strString
+    End Sub
+
+    Private Sub mnuIExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIExit.Click
+        Application.Exit()
+    End Sub
+
+    Private Sub mnuIHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIHelp.Click
+        Dim frmGH As New Generize.frmGHelp
+        frmGH.Show()
+    End Sub
+
+    Private Sub mnuIContact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIContact.Click
+        System.Diagnostics.Process.Start("mailto:info@softhouse.example?subject=Generize")
+    End Sub
+
+    Private Sub mnuIInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIInfo.Click
+        Dim frmI As New Generize.frmInfo
+        frmI.Show()
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        System.Diagnostics.Process.Start("http://www.softhouse.example")
+    End Sub
+End Class
