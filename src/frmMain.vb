@@ -61,24 +61,18 @@ Public Class frmMain
 
     End Sub
     Public Sub upper()
-        Dim strUpper As Integer = 0
         Dim UpperChars As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
-        strUpper = RandomIndex(26)
-        strString = UpperChars.Chars(strUpper)
+        strString = UpperChars.Chars(RandomIndex(26))
         strPassword = strPassword + strString
     End Sub
     Public Sub lower()
-        Dim strLower As Integer = 0
         Dim LowerChars As String = "abcdefghijklmnopqrstuvwxyz"
-        strLower = RandomIndex(26)
-        strString = LowerChars.Chars(strLower)
+        strString = LowerChars.Chars(RandomIndex(26))
         strPassword = strPassword + strString
     End Sub
     Public Sub number()
-        Dim intNumber As Integer = 0
-        intNumber = RandomIndex(10)
         ' Converts the number 0 to 9 to its one-digit text.
-        strString = intNumber
+        strString = RandomIndex(10)
         strPassword = strPassword + strString
     End Sub
 
