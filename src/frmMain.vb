@@ -10,7 +10,7 @@ Public Class frmMain
 
     End Sub
 
-    Dim strString As String
+    Dim strChar As String
     Dim strPassword As String
     Private ReadOnly rng As New System.Security.Cryptography.RNGCryptoServiceProvider
 
@@ -31,26 +31,26 @@ Public Class frmMain
     Private Sub cmdGenerize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGenerize.Click
         If IsNumeric(txtLength.Text) Then
             txtPassword.Clear()
-            strString = ""
+            strChar = ""
             ' The helpers append to strPassword, so it must be cleared before each run.
             strPassword = ""
 
-            Dim Lenght As Integer
+            Dim intLength As Integer
             Dim i As Integer
-            Lenght = txtLength.Text
-            Dim strCase As Integer = 0
+            intLength = txtLength.Text
+            Dim intCase As Integer = 0
 
             ' A zero or negative length runs no passes and leaves the password empty. MaxLength 2
             ' caps the length at 99.
-            For i = 1 To Lenght
+            For i = 1 To intLength
                 ' Each class has a 1/3 chance, so any one digit appears with chance 1/30 and any
                 ' one letter with 1/78.
-                strCase = RandomIndex(3)
-                If strCase = 0 Then
+                intCase = RandomIndex(3)
+                If intCase = 0 Then
                     upper()
-                ElseIf strCase = 1 Then
+                ElseIf intCase = 1 Then
                     lower()
-                ElseIf strCase = 2 Then
+                ElseIf intCase = 2 Then
                     number()
                 End If
             Next
@@ -62,18 +62,18 @@ Public Class frmMain
     End Sub
     Public Sub upper()
         Dim UpperChars As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
-        strString = UpperChars.Chars(RandomIndex(26))
-        strPassword = strPassword + strString
+        strChar = UpperChars.Chars(RandomIndex(26))
+        strPassword = strPassword + strChar
     End Sub
     Public Sub lower()
         Dim LowerChars As String = "abcdefghijklmnopqrstuvwxyz"
-        strString = LowerChars.Chars(RandomIndex(26))
-        strPassword = strPassword + strString
+        strChar = LowerChars.Chars(RandomIndex(26))
+        strPassword = strPassword + strChar
     End Sub
     Public Sub number()
         ' Converts the number 0 to 9 to its one-digit text.
-        strString = RandomIndex(10)
-        strPassword = strPassword + strString
+        strChar = RandomIndex(10)
+        strPassword = strPassword + strChar
     End Sub
 
     Private Sub mnuIExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIExit.Click
